@@ -32,7 +32,7 @@ Public Class Form2
         ' Append is False, so each click overwrites the previous file; an empty box still writes
         ' an empty file and opens it.
         My.Computer.FileSystem.WriteAllText(savepath, TextBox1.Text, False)
-        System.Diagnostics.Process.Start("notepad.exe", savepath)
+        System.Diagnostics.Process.Start("notepad.exe", """" + savepath + """")
 
     End Sub
 
@@ -47,6 +47,10 @@ Public Class Form2
         savepath = dest + "\swift_box_html_generator_HTML.txt"
         ' As with the CSS file, this overwrites on each click and is written even when empty.
         My.Computer.FileSystem.WriteAllText(savepath, TextBox2.Text, False)
-        System.Diagnostics.Process.Start("notepad.exe", savepath)
+        System.Diagnostics.Process.Start("notepad.exe", """" + savepath + """")
+    End Sub
+
+    Private Sub TextBox1_TextChanged(sender As Object, e As EventArgs) Handles TextBox1.TextChanged, TextBox2.TextChanged
+        WebBrowser1.DocumentText = "<style>" + TextBox1.Text + "</style>" + TextBox2.Text
     End Sub
 End Class
