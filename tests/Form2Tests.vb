@@ -116,11 +116,12 @@ Public Class Form2Tests
     Public Sub OpenInNotepadFromAnEmptyBoxSavesAnEmptyFileAndOpensIt()
         WithForm(
             Sub(form)
+                Dim saved As String = Path.Combine(Folder, "swift_box_html_generator_CSS.txt")
                 form.TextBox1.Text = "full"
                 ClickAndReadOpened(form.Button3)
                 form.TextBox1.Text = ""
-                Assert.Equal(Path.Combine(Folder, "swift_box_html_generator_CSS.txt"), ClickAndReadOpened(form.Button3))
-                Assert.Equal("", File.ReadAllText(Path.Combine(Folder, "swift_box_html_generator_CSS.txt")))
+                Assert.Equal(saved, ClickAndReadOpened(form.Button3))
+                Assert.Equal("", File.ReadAllText(saved))
             End Sub)
     End Sub
 End Class
